@@ -1,0 +1,49 @@
+Partial Class frmLGChange
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtAfterGroup4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayerF As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayerE As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayerD As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayerC As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayerB As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayerA As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayer9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayer8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayer7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayer6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayer5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayer4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayer3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayer2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayer1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAfterLayer0 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents beforeLayer3 As System.Windows.Forms.Label
+    Friend WithEvents beforeLayer2 As System.Windows.Forms.Label
+    Friend WithEvents beforeLayer1 As System.Windows.Forms.Label
+    Friend WithEvents beforeLayer0 As System.Windows.Forms.Label
+    Friend WithEvents beforeLayer7 As System.Windows.Forms.Label
+    Friend WithEvents beforeLayer6 As System.Windows.Forms.Label
+    Friend WithEvents beforeLayer5 As System.Windows.Forms.Label
+    Friend WithEvents beforeLayer4 As System.Windows.Forms.Label
+    Friend WithEvents beforeLayerF As System.Windows.Forms.Label
+    Friend WithEvents beforeLayerE As System.Windows.Forms.Label
+    Friend WithEvents beforeLayerD As System.Windows.Forms.Label
+    Friend WithEvents beforeLayerC As System.Windows.Forms.Label
+    Friend WithEvents beforeLayerB As System.Windows.Forms.Label
+    Friend WithEvents beforeLayerA As System.Windows.Forms.Label
+    Friend WithEvents beforeLayer9 As System.Windows.Forms.Label
+    Friend WithEvents beforeLayer8 As System.Windows.Forms.Label
+    Friend WithEvents lblLineColor0 As System.Windows.Forms.Label
+    Friend WithEvents lblLineColor8 As System.Windows.Forms.Label
+    Friend WithEvents lblLineColor7 As System.Windows.Forms.Label
+    Friend WithEvents lblLineColor6 As System.Windows.Forms.Label
+    Friend WithEvents lblLineColor5 As System.Windows.Forms.Label
+    Friend WithEvents lblLineColor4 As System.Windows.Forms.Label
+    Friend WithEvents lblLineColor3 As System.Windows.Forms.Label
+    Friend WithEvents lblLineColor2 As System.Windows.Forms.Label
+    Friend WithEvents lblLineColor1 As System.Windows.Forms.Label
+    Friend WithEvents cboAfterColor0 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+End Class
