@@ -228,7 +228,7 @@ Partial Public Class frmLGChange
     Private Sub btnChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChange.Click
         Dim tempStr As String
 
-        writeLLGS(currentFileName)
+        If currentFileName = "" Then writeLLGS() Else writeLLGS(currentFileName)
         Dim sr As New System.IO.StreamReader("jwc_temp.txt", System.Text.Encoding.GetEncoding("Shift-JIS"))
         Dim sw As New System.IO.StreamWriter("temp.txt", False, System.Text.Encoding.GetEncoding("Shift-JIS"))
 
