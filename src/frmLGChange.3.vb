@@ -433,6 +433,8 @@ Partial Public Class frmLGChange
                     textWidth2 = (Val(lblMojiWidth(scCurrentNum - 1).Text) + Val(lblMojiSpace(scCurrentNum - 1).Text)) * tempVal
                     textHeight1 = Val(lblMojiHeight(element).Text)
                     textHeight2 = Val(lblMojiHeight(scCurrentNum - 1).Text)
+                    textX = (textWidth2 - textWidth1) / 2
+                    textY = (textHeight2 - textHeight1) / 2
 
                     If lc Mod 3 = 0 Then
                         textX *= -1
