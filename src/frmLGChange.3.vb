@@ -163,10 +163,9 @@ Partial Public Class frmLGChange
             obj1(index).text = strTemp
 
             If colorFlag Then
-                ' The value is used directly as an index into the colour tables, which
-                ' initializeColor fills at 0 to 8.
-                obj1(index).BackColor = backColorSet(CInt(strTemp))
-                obj1(index).ForeColor = foreColorSet(CInt(strTemp))
+                ' Colour number c is drawn with table entry c - 1, as on the colour tab.
+                obj1(index).BackColor = backColorSet(CInt(strTemp) - 1)
+                obj1(index).ForeColor = foreColorSet(CInt(strTemp) - 1)
             End If
 
         Next index
