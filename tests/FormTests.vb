@@ -295,12 +295,13 @@ ch 1 2 1 0 ""Z
         f.txtAfterLayer4.Text = "8"
         f.mnuViewLayer.PerformClick()
         Dim list = Global.jw_ChAttr2.My.MyProject.Forms.frmLayerList
+        Dim firstRow = Function() list.lvLayer.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text)
         Assert.True(list.Visible)
-        Assert.Equal({"2", "4", "2", "8"}, list.lvLayer.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
+        Assert.Equal({"2", "4", "2", "8"}, firstRow())
         Assert.Equal(1, list.lvLayer.Items.Count)
         f.txtAfterGroup4.Text = "e"
         f.txtAfterLayer4.Text = "4"
-        Assert.Equal({"2", "4", "E", "4"}, list.lvLayer.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
+        Assert.Equal({"2", "4", "E", "4"}, firstRow())
         f.txtAfterGroup4.Text = "2"
         Assert.Equal(0, list.lvLayer.Items.Count)
     End Sub
