@@ -45,167 +45,167 @@ Partial Public Class frmLGChange
         currentFileName = LLGSFile
         Me.Text = "属性変更ツール2 - [" & currentFileName & "]"
         'ファイルを開く
-        Dim sr As New System.IO.StreamReader(LLGSFile, enc)
+        Using sr As New System.IO.StreamReader(LLGSFile, enc)
 
-        'エンコーディングを考慮して読み込み
-        data = sr.ReadLine()   'ver
-        ' A first line of "Ver 2.0" selects the comma-separated format only when more lines
-        ' follow. Any other first line is read as the before-group value of the older
-        ' one-value-per-line format.
-        If sr.Peek >= 0 Then
-            If data = "Ver 2.0" Then
-                isNewVer = True
-            End If
-        End If
-        If isNewVer Then
+            'エンコーディングを考慮して読み込み
+            data = sr.ReadLine()   'ver
+            ' A first line of "Ver 2.0" selects the comma-separated format only when more lines
+            ' follow. Any other first line is read as the before-group value of the older
+            ' one-value-per-line format.
             If sr.Peek >= 0 Then
-                data = sr.ReadLine()
-                ' Val with "&H" reads the line as hex. Anything outside 0 to F falls back to index
-                ' 0.
-                dv = Val("&H" & data)
-                If dv < 0 Or dv > 15 Then dv = 0
-                Me.cboBeforeGroup.SelectedIndex = dv
+                If data = "Ver 2.0" Then
+                    isNewVer = True
+                End If
             End If
+            If isNewVer Then
+                If sr.Peek >= 0 Then
+                    data = sr.ReadLine()
+                    ' Val with "&H" reads the line as hex. Anything outside 0 to F falls back to index
+                    ' 0.
+                    dv = Val("&H" & data)
+                    If dv < 0 Or dv > 15 Then dv = 0
+                    Me.cboBeforeGroup.SelectedIndex = dv
+                End If
 
-            If sr.Peek >= 0 Then
-                data = sr.ReadLine()
-                vals = data.Split(",")
-                For i = 0 To UBound(txtAfterGroup, 1)
-                    ' writeLLGS ends every value line with a comma, so Split gives one extra empty
-                    ' element. Stopping at UBound(vals) drops it: 16 values plus the comma give 17
-                    ' elements, UBound 16, and indexes 0 to 15 are read. A short line fills only
-                    ' the first entries and leaves the rest as they were.
-                    If i >= UBound(vals, 1) Then Exit For
-                    Me.txtAfterGroup(i).Text = Me.convHex(vals(i))
-                Next
-            End If
-            If sr.Peek >= 0 Then
-                data = sr.ReadLine()
-                vals = data.Split(",")
-                For i = 0 To UBound(txtAfterLayer, 1)
-                    If i >= UBound(vals, 1) Then Exit For
-                    Me.txtAfterLayer(i).Text = Me.convHex(vals(i))
-                Next
-            End If
+                If sr.Peek >= 0 Then
+                    data = sr.ReadLine()
+                    vals = data.Split(",")
+                    For i = 0 To UBound(txtAfterGroup, 1)
+                        ' writeLLGS ends every value line with a comma, so Split gives one extra empty
+                        ' element. Stopping at UBound(vals) drops it: 16 values plus the comma give 17
+                        ' elements, UBound 16, and indexes 0 to 15 are read. A short line fills only
+                        ' the first entries and leaves the rest as they were.
+                        If i >= UBound(vals, 1) Then Exit For
+                        Me.txtAfterGroup(i).Text = Me.convHex(vals(i))
+                    Next
+                End If
+                If sr.Peek >= 0 Then
+                    data = sr.ReadLine()
+                    vals = data.Split(",")
+                    For i = 0 To UBound(txtAfterLayer, 1)
+                        If i >= UBound(vals, 1) Then Exit For
+                        Me.txtAfterLayer(i).Text = Me.convHex(vals(i))
+                    Next
+                End If
 
-            ' Each before-group i has two lines in order, its group row and then its layer row.
-            ' The order must match the loop in writeLLGS.
-            For i = 0 To UBound(Me.afterGroup, 1) '1行ごとに処理
-                If sr.Peek < 0 Then Exit For
+                ' Each before-group i has two lines in order, its group row and then its layer row.
+                ' The order must match the loop in writeLLGS.
+                For i = 0 To UBound(Me.afterGroup, 1) '1行ごとに処理
+                    If sr.Peek < 0 Then Exit For
 
-                data = sr.ReadLine()   'グループコントロール
-                vals = data.Split(",")
-                ' Both index loops use the bound of the first dimension, as writeLLGS does, so the
-                ' count read per row matches the count written.
-                For j = 0 To UBound(Me.afterGroup, 1) '16組のカンマ分け
-                    If j >= UBound(vals, 1) Then Exit For
-                    Me.afterGroup(i, j) = Me.convHex(vals(j))
-                Next
-                If sr.Peek < 0 Then Exit For
-
-                data = sr.ReadLine()   'レイヤーコントロール
-                vals = data.Split(",")
-                For j = 0 To UBound(Me.afterLayer, 1) '16組のカンマ分け
-                    If j >= UBound(vals, 1) Then Exit For
-                    Me.afterLayer(i, j) = Me.convHex(vals(j))
-                Next
-            Next
-
-            If sr.Peek >= 0 Then
-                data = sr.ReadLine()   '色データ
-                vals = data.Split(",")
-                For i = 0 To UBound(Me.cboAfterColor, 1) '16組のカンマ分け
-                    If i >= UBound(vals, 1) Then Exit For
-                    Me.cboAfterColor(i).Text = Me.convHex(vals(i))
-                Next
-            End If
-            If sr.Peek >= 0 Then
-                data = sr.ReadLine()   '文字属性データ
-                vals = data.Split(",")
-                For i = 0 To UBound(Me.cboAfterMojishu, 1) '16組のカンマ分け
-                    If i >= UBound(vals, 1) Then Exit For
-                    Me.cboAfterMojishu(i).Text = Me.convHex(vals(i))
-                Next
-            End If
-            If sr.Peek >= 0 Then
-                data = sr.ReadLine()   'フォントデータ
-                vals = data.Split(",")
-                For i = 0 To UBound(Me.cboAfterFont, 1) '2組のカンマ分け
-                    If i >= UBound(vals, 1) Then Exit For
-                    Me.cboAfterFont(i).Text = vals(i)
-                Next
-            End If
-
-        Else
-            If sr.Peek >= 0 Then
-                dv = Val("&H" & data)
-                If dv < 0 Or dv > 15 Then dv = 0
-                Me.cboBeforeGroup.SelectedIndex = dv
-            End If
-
-            ' Once the older file runs out, each group keeps the before-group text, each layer
-            ' becomes its own index, and colour and text type become the identity index i.
-            For i = 0 To UBound(Me.afterGroup, 1) '1行ごとに処理
-                If sr.Peek < 0 Then
-                    Me.txtAfterGroup(i).Text = Me.cboBeforeGroup.Text
-                Else
                     data = sr.ReadLine()   'グループコントロール
-                    Me.txtAfterGroup(i).Text = Me.convHex(data)
+                    vals = data.Split(",")
+                    ' Both index loops use the bound of the first dimension, as writeLLGS does, so the
+                    ' count read per row matches the count written.
+                    For j = 0 To UBound(Me.afterGroup, 1) '16組のカンマ分け
+                        If j >= UBound(vals, 1) Then Exit For
+                        Me.afterGroup(i, j) = Me.convHex(vals(j))
+                    Next
+                    If sr.Peek < 0 Then Exit For
 
-                End If
-            Next
-
-            For i = 0 To UBound(Me.afterLayer, 1)
-                If sr.Peek < 0 Then
-                    Me.txtAfterLayer(i).Text = Hex(i)
-                Else
                     data = sr.ReadLine()   'レイヤーコントロール
-                    Me.txtAfterLayer(i).Text = Me.convHex(data)
-                End If
-            Next
+                    vals = data.Split(",")
+                    For j = 0 To UBound(Me.afterLayer, 1) '16組のカンマ分け
+                        If j >= UBound(vals, 1) Then Exit For
+                        Me.afterLayer(i, j) = Me.convHex(vals(j))
+                    Next
+                Next
 
-            ' In the older format one line before the colour indexes is read and not used.
-            data = sr.ReadLine()   '色データ
-            For i = 0 To UBound(Me.cboAfterColor, 1)
-                If sr.Peek < 0 Then
-                    Me.cboAfterColor(i).SelectedIndex = i
-                Else
+                If sr.Peek >= 0 Then
+                    data = sr.ReadLine()   '色データ
+                    vals = data.Split(",")
+                    For i = 0 To UBound(Me.cboAfterColor, 1) '16組のカンマ分け
+                        If i >= UBound(vals, 1) Then Exit For
+                        Me.cboAfterColor(i).Text = Me.convHex(vals(i))
+                    Next
+                End If
+                If sr.Peek >= 0 Then
+                    data = sr.ReadLine()   '文字属性データ
+                    vals = data.Split(",")
+                    For i = 0 To UBound(Me.cboAfterMojishu, 1) '16組のカンマ分け
+                        If i >= UBound(vals, 1) Then Exit For
+                        Me.cboAfterMojishu(i).Text = Me.convHex(vals(i))
+                    Next
+                End If
+                If sr.Peek >= 0 Then
+                    data = sr.ReadLine()   'フォントデータ
+                    vals = data.Split(",")
+                    For i = 0 To UBound(Me.cboAfterFont, 1) '2組のカンマ分け
+                        If i >= UBound(vals, 1) Then Exit For
+                        Me.cboAfterFont(i).Text = vals(i)
+                    Next
+                End If
+
+            Else
+                If sr.Peek >= 0 Then
+                    dv = Val("&H" & data)
+                    If dv < 0 Or dv > 15 Then dv = 0
+                    Me.cboBeforeGroup.SelectedIndex = dv
+                End If
+
+                ' Once the older file runs out, each group keeps the before-group text, each layer
+                ' becomes its own index, and colour and text type become the identity index i.
+                For i = 0 To UBound(Me.afterGroup, 1) '1行ごとに処理
+                    If sr.Peek < 0 Then
+                        Me.txtAfterGroup(i).Text = Me.cboBeforeGroup.Text
+                    Else
+                        data = sr.ReadLine()   'グループコントロール
+                        Me.txtAfterGroup(i).Text = Me.convHex(data)
+
+                    End If
+                Next
+
+                For i = 0 To UBound(Me.afterLayer, 1)
+                    If sr.Peek < 0 Then
+                        Me.txtAfterLayer(i).Text = Hex(i)
+                    Else
+                        data = sr.ReadLine()   'レイヤーコントロール
+                        Me.txtAfterLayer(i).Text = Me.convHex(data)
+                    End If
+                Next
+
+                ' In the older format one line before the colour indexes is read and not used.
+                data = sr.ReadLine()   '色データ
+                For i = 0 To UBound(Me.cboAfterColor, 1)
+                    If sr.Peek < 0 Then
+                        Me.cboAfterColor(i).SelectedIndex = i
+                    Else
+                        data = sr.ReadLine()
+                        Me.cboAfterColor(i).SelectedIndex = CInt(data)
+                    End If
+                Next
+
+                For i = 0 To UBound(Me.cboAfterMojishu, 1)
+                    If sr.Peek < 0 Then
+                        Me.cboAfterMojishu(i).SelectedIndex = i
+                    Else
+                        data = sr.ReadLine()
+                        Me.cboAfterMojishu(i).SelectedIndex = CInt(data)
+                    End If
+                Next
+
+                For i = 0 To UBound(Me.cboAfterFont, 1)
+                    If sr.Peek < 0 Then Exit For
                     data = sr.ReadLine()
-                    Me.cboAfterColor(i).SelectedIndex = CInt(data)
-                End If
-            Next
-
-            For i = 0 To UBound(Me.cboAfterMojishu, 1)
-                If sr.Peek < 0 Then
-                    Me.cboAfterMojishu(i).SelectedIndex = i
-                Else
-                    data = sr.ReadLine()
-                    Me.cboAfterMojishu(i).SelectedIndex = CInt(data)
-                End If
-            Next
-
-            For i = 0 To UBound(Me.cboAfterFont, 1)
-                If sr.Peek < 0 Then Exit For
+                    Me.cboAfterFont(i).Text = data
+                Next
+            End If
+            ' The three checkbox flags are optional trailing lines holding "True" or "False" as
+            ' written by writeLLGS.
+            If sr.Peek > 0 Then
                 data = sr.ReadLine()
-                Me.cboAfterFont(i).Text = data
-            Next
-        End If
-        ' The three checkbox flags are optional trailing lines holding "True" or "False" as
-        ' written by writeLLGS.
-        If sr.Peek > 0 Then
-            data = sr.ReadLine()
-            Me.chkChangeLayerOff.Checked = CBool(data)
-        End If
-        If sr.Peek > 0 Then
-            data = sr.ReadLine()
-            Me.chkChangeColorOff.Checked = CBool(data)
-        End If
-        If sr.Peek > 0 Then
-            data = sr.ReadLine()
-            Me.chkChangeMojiOff.Checked = CBool(data)
-        End If
+                Me.chkChangeLayerOff.Checked = CBool(data)
+            End If
+            If sr.Peek > 0 Then
+                data = sr.ReadLine()
+                Me.chkChangeColorOff.Checked = CBool(data)
+            End If
+            If sr.Peek > 0 Then
+                data = sr.ReadLine()
+                Me.chkChangeMojiOff.Checked = CBool(data)
+            End If
 
-        sr.Close()
+        End Using
     End Sub
 
     Private Sub writeLLGS(Optional ByVal LLGSFile As String = "LLGS.set")
