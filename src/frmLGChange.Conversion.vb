@@ -354,7 +354,7 @@ Partial Public Class frmLGChange
     Private Sub changeMoji()
 
         Dim lc As Integer
-        Dim strShrink As String = ""
+        Dim strFontLine As String = ""
         Dim scCurrentNum As Integer
         Dim cnNum As Integer
         Dim tempStr As String
@@ -362,7 +362,7 @@ Partial Public Class frmLGChange
 
         Dim element As Integer, currentGroup As Integer
 
-        Dim strJI As String = "cn""$"
+        Dim strFontHead As String = "cn""$"
 
         Dim tempVal As Single
         Dim textWidth1 As Double, textWidth2 As Double
@@ -382,7 +382,7 @@ Partial Public Class frmLGChange
             'とりあえず"cn"であればそこを取り出し、数値を格納する
             If Microsoft.VisualBasic.Left(tempStr, "cn".Length) = "cn" _
                     And (Microsoft.VisualBasic.Left(tempStr, "cn0".Length) <> "cn0") _
-                    And (Microsoft.VisualBasic.Left(tempStr, strJI.Length) <> strJI) Then
+                    And (Microsoft.VisualBasic.Left(tempStr, strFontHead.Length) <> strFontHead) Then
                 cnNum = Mid(tempStr, Len("cn") + 1)
                 If cnNum > 0 Then
                     scCurrentNum = cnNum
@@ -396,15 +396,15 @@ Partial Public Class frmLGChange
                 scCurrentNum = 0
                 subStituteFlag = True
 
-            ElseIf Microsoft.VisualBasic.Left(tempStr, strJI.Length) = strJI Then
+            ElseIf Microsoft.VisualBasic.Left(tempStr, strFontHead.Length) = strFontHead Then
                 If scCurrentNum > 0 Then    '(+1)していたのでこのような形になる
                     If cboAfterFont(scCurrentNum - 1).Text <> "" Then
-                        tempStr = strJI & "<" & cboAfterFont(scCurrentNum - 1).Text & ">"
+                        tempStr = strFontHead & "<" & cboAfterFont(scCurrentNum - 1).Text & ">"
                     End If
-                    strShrink = tempStr
+                    strFontLine = tempStr
                 Else
                     '文字種の1行目は
-                    strShrink = tempStr
+                    strFontLine = tempStr
                 End If
                 ' A font line read from the file already covers what follows, so no extra font
                 ' line is inserted.
@@ -460,12 +460,12 @@ Partial Public Class frmLGChange
                 If subStituteFlag Then
                     If scCurrentNum > 0 Then
                         If cboAfterFont(scCurrentNum - 1).Text <> "" Then
-                            tempStr = strJI & "<" & cboAfterFont(scCurrentNum - 1).Text & ">" & vbCrLf & tempStr
+                            tempStr = strFontHead & "<" & cboAfterFont(scCurrentNum - 1).Text & ">" & vbCrLf & tempStr
                         Else
-                            tempStr = strShrink & vbCrLf & tempStr
+                            tempStr = strFontLine & vbCrLf & tempStr
                         End If
                     Else
-                        tempStr = strShrink & vbCrLf & tempStr
+                        tempStr = strFontLine & vbCrLf & tempStr
                     End If
                 End If
                 subStituteFlag = False  '一つのif文であったときのみ, 発効(cn途中のcnを考慮)

@@ -1,7 +1,7 @@
 Partial Public Class frmLGChange
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLGChange_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The control arrays must be built first, because the initialise and default steps that
         ' follow go through them.
         Me.setArrayControl()
