@@ -19,7 +19,7 @@ Partial Public Class frmLGChange
     End Sub
 
     Private Sub SaveFile()
-        SFD1.Filter = "setファイル(*.set)|*.set|すべてのファイル|*.*"
+        SFD1.Filter = FILE_FILTER
         Dim stRet As DialogResult = SFD1.ShowDialog
 
         If stRet = DialogResult.OK Then
@@ -97,7 +97,7 @@ Partial Public Class frmLGChange
         Dim tmp As String
 
         '変更前の値をセットする
-        tmpReader = New System.IO.StreamReader("jwc_temp.txt")
+        tmpReader = New System.IO.StreamReader(DEFAULT_JWC_FILE)
         tmp = tmpReader.ReadLine()
         While (tmpReader.Peek() >= 0)
 
@@ -111,16 +111,16 @@ Partial Public Class frmLGChange
 
             textWord = Microsoft.VisualBasic.Left(tmp, length)
 
-            If textWord = "hs " Then
+            If textWord = SHUKU_HEAD Then
                 setShukushaku(Mid(tmp, 4))
-            ElseIf textWord = "hch" Then
+            ElseIf textWord = MOJI_HEIGHT_NAME Then
                 ' The values start after the three-letter key and its space.
                 setMojiAttribute(lblMojiHeight, Mid(tmp, 5))
-            ElseIf textWord = "hcw" Then
+            ElseIf textWord = MOJI_WIDTH_NAME Then
                 setMojiAttribute(lblMojiWidth, Mid(tmp, 5))
-            ElseIf textWord = "hcd" Then
+            ElseIf textWord = MOJI_SPACE_NAME Then
                 setMojiAttribute(lblMojiSpace, Mid(tmp, 5))
-            ElseIf textWord = "hcc" Then
+            ElseIf textWord = MOJI_COLOR_NAME Then
                 setMojiAttribute(lblMojiColor, Mid(tmp, 5), True)
                 ' Nothing after the hcc line is read.
                 Exit While
@@ -228,8 +228,8 @@ Partial Public Class frmLGChange
         Dim tempStr As String
 
         If currentFileName = "" Then writeLLGS() Else writeLLGS(currentFileName)
-        Dim sr As New System.IO.StreamReader("jwc_temp.txt", System.Text.Encoding.GetEncoding("Shift-JIS"))
-        Dim sw As New System.IO.StreamWriter("temp.txt", False, System.Text.Encoding.GetEncoding("Shift-JIS"))
+        Dim sr As New System.IO.StreamReader(DEFAULT_JWC_FILE, System.Text.Encoding.GetEncoding(DEFAULT_ENCODE))
+        Dim sw As New System.IO.StreamWriter(DEFAULT_TEMP_FILE, False, System.Text.Encoding.GetEncoding(DEFAULT_ENCODE))
 
         While (sr.Peek() >= 0)
             tempStr = sr.ReadLine()
@@ -249,17 +249,17 @@ Partial Public Class frmLGChange
         ' The steps therefore chain in the order layer, colour, text, and the result always ends
         ' up in temp.txt. With all three off, temp.txt holds only the hq to hd copy.
         If chkChangeLayerOff.Checked = False Then
-            FileCopy("temp.txt", "jwc_temp.txt")
+            FileCopy(DEFAULT_TEMP_FILE, DEFAULT_JWC_FILE)
             changeLayer()
         End If
 
         If chkChangeColorOff.Checked = False Then
-            FileCopy("temp.txt", "jwc_temp.txt")
+            FileCopy(DEFAULT_TEMP_FILE, DEFAULT_JWC_FILE)
             changeColor()
         End If
 
         If chkChangeMojiOff.Checked = False Then
-            FileCopy("temp.txt", "jwc_temp.txt")
+            FileCopy(DEFAULT_TEMP_FILE, DEFAULT_JWC_FILE)
             changeMoji()
         End If
 
@@ -277,9 +277,9 @@ Partial Public Class frmLGChange
         crRow = -1
         crCol = -1
 
-        sr = New System.IO.StreamReader("jwc_temp.txt", System.Text.Encoding.GetEncoding("Shift-JIS"))
+        sr = New System.IO.StreamReader(DEFAULT_JWC_FILE, System.Text.Encoding.GetEncoding(DEFAULT_ENCODE))
         Dim sw As System.IO.StreamWriter
-        sw = New System.IO.StreamWriter("temp.txt", False, System.Text.Encoding.GetEncoding("Shift-JIS"))
+        sw = New System.IO.StreamWriter(DEFAULT_TEMP_FILE, False, System.Text.Encoding.GetEncoding(DEFAULT_ENCODE))
 
         While (sr.Peek() >= 0)
             tempStr = sr.ReadLine()
@@ -287,8 +287,8 @@ Partial Public Class frmLGChange
 
             ' Expects an lg line before the first ly line, since crCol and crRow start at -1.
             ' Group and layer come from the last character only, read as one hex digit 0 to F.
-            If Microsoft.VisualBasic.Left(tempStr, 2) = "lg" Or Microsoft.VisualBasic.Left(tempStr, 2) = "ly" Then
-                If Microsoft.VisualBasic.Left(tempStr, 2) = "lg" Then
+            If Microsoft.VisualBasic.Left(tempStr, 2) = LAYER_GROUP_HEAD Or Microsoft.VisualBasic.Left(tempStr, 2) = LAYER_HEAD Then
+                If Microsoft.VisualBasic.Left(tempStr, 2) = LAYER_GROUP_HEAD Then
                     crCol = Val("&H" & Microsoft.VisualBasic.Right(tempStr, 1))
                     ' The original lg line is dropped here and rewritten in front of each ly line
                     ' that follows.
@@ -302,10 +302,10 @@ Partial Public Class frmLGChange
                     ' afterGroup(3,5)="A" and afterLayer(3,5)="2" gives lga and ly2.
                     If Hex(crCol) <> afterGroup(crCol, crRow) Or _
                        Hex(crRow) <> afterLayer(crCol, crRow) Then
-                        tempStr = "lg" & afterGroup(crCol, crRow).ToLower & vbCrLf & _
-                                  "ly" & afterLayer(crCol, crRow).ToLower
+                        tempStr = LAYER_GROUP_HEAD & afterGroup(crCol, crRow).ToLower & vbCrLf & _
+                                  LAYER_HEAD & afterLayer(crCol, crRow).ToLower
                     Else
-                        tempStr = "lg" & Hex(crCol).ToLower & vbCrLf & tempStr
+                        tempStr = LAYER_GROUP_HEAD & Hex(crCol).ToLower & vbCrLf & tempStr
                     End If
                 End If
             End If
@@ -326,22 +326,22 @@ Partial Public Class frmLGChange
         Dim lc As Integer
         Dim sr As System.IO.StreamReader
 
-        strLCLen = "lc".Length()
+        strLCLen = COLOR_HEAD.Length()
 
-        sr = New System.IO.StreamReader("jwc_temp.txt", System.Text.Encoding.GetEncoding("Shift-JIS"))
+        sr = New System.IO.StreamReader(DEFAULT_JWC_FILE, System.Text.Encoding.GetEncoding(DEFAULT_ENCODE))
         Dim sw As System.IO.StreamWriter
-        sw = New System.IO.StreamWriter("temp.txt", False, System.Text.Encoding.GetEncoding("Shift-JIS"))
+        sw = New System.IO.StreamWriter(DEFAULT_TEMP_FILE, False, System.Text.Encoding.GetEncoding(DEFAULT_ENCODE))
 
         While (sr.Peek() >= 0)
             tempStr = sr.ReadLine()
 
-            If Microsoft.VisualBasic.Left(tempStr, strLCLen) = "lc" Then    'lcならば
+            If Microsoft.VisualBasic.Left(tempStr, strLCLen) = COLOR_HEAD Then    'lcならば
                 ' Val reads the number after lc, and 0 or a non-numeric tail leaves the line as it
                 ' is. Example: lc3 with the third colour combo showing 5 becomes lc5. lc must not
                 ' exceed the number of colour combos.
                 lc = Val(tempStr.Substring(strLCLen))
                 If lc > 0 Then
-                    tempStr = "lc" & cboAfterColor(lc - 1).Text
+                    tempStr = COLOR_HEAD & cboAfterColor(lc - 1).Text
                 End If
             End If
 
@@ -371,28 +371,28 @@ Partial Public Class frmLGChange
         Dim textX As Double, textY As Double
         Dim sr As System.IO.StreamReader
 
-        sr = New System.IO.StreamReader("jwc_temp.txt", System.Text.Encoding.GetEncoding("Shift-JIS"))
+        sr = New System.IO.StreamReader(DEFAULT_JWC_FILE, System.Text.Encoding.GetEncoding(DEFAULT_ENCODE))
         Dim sw As System.IO.StreamWriter
-        sw = New System.IO.StreamWriter("temp.txt", False, System.Text.Encoding.GetEncoding("Shift-JIS"))
+        sw = New System.IO.StreamWriter(DEFAULT_TEMP_FILE, False, System.Text.Encoding.GetEncoding(DEFAULT_ENCODE))
 
         While (sr.Peek() >= 0)
             tempStr = sr.ReadLine()
 
             '文字種(subStituteFlag = True)で、
             'とりあえず"cn"であればそこを取り出し、数値を格納する
-            If Microsoft.VisualBasic.Left(tempStr, "cn".Length) = "cn" _
-                    And (Microsoft.VisualBasic.Left(tempStr, "cn0".Length) <> "cn0") _
+            If Microsoft.VisualBasic.Left(tempStr, MOJI_HEAD.Length) = MOJI_HEAD _
+                    And (Microsoft.VisualBasic.Left(tempStr, MOJI_NINNI_HEAD.Length) <> MOJI_NINNI_HEAD) _
                     And (Microsoft.VisualBasic.Left(tempStr, strFontHead.Length) <> strFontHead) Then
-                cnNum = Mid(tempStr, Len("cn") + 1)
+                cnNum = Mid(tempStr, Len(MOJI_HEAD) + 1)
                 If cnNum > 0 Then
                     scCurrentNum = cnNum
                     ' Example: cn3 with the third type combo set to 5 becomes cn5. A cnNum of 0 or
                     ' less leaves the line as it is.
-                    tempStr = "cn" & cboAfterMojishu(cnNum - 1).Text
+                    tempStr = MOJI_HEAD & cboAfterMojishu(cnNum - 1).Text
                     subStituteFlag = True
                 End If
 
-            ElseIf Microsoft.VisualBasic.Left(tempStr, "cn0".Length) = "cn0" Then   '文字種 終了
+            ElseIf Microsoft.VisualBasic.Left(tempStr, MOJI_NINNI_HEAD.Length) = MOJI_NINNI_HEAD Then   '文字種 終了
                 scCurrentNum = 0
                 subStituteFlag = True
 
@@ -411,15 +411,15 @@ Partial Public Class frmLGChange
                 subStituteFlag = False  'cnとは逆の流れでいく
 
             Else
-                If Microsoft.VisualBasic.Left(tempStr, "cc".Length) = "cc" Then
+                If Microsoft.VisualBasic.Left(tempStr, MOJI_KIJUN_HEAD.Length) = MOJI_KIJUN_HEAD Then
                     lc = Mid(tempStr, 3)
                 End If
-                If Microsoft.VisualBasic.Left(tempStr, "lg".Length) = "lg" Then
-                    currentGroup = Val("&H" & Mid(tempStr, "lg".Length + 1))
+                If Microsoft.VisualBasic.Left(tempStr, LAYER_GROUP_HEAD.Length) = LAYER_GROUP_HEAD Then
+                    currentGroup = Val("&H" & Mid(tempStr, LAYER_GROUP_HEAD.Length + 1))
                 End If
 
                 'とりあえずのデータだけではいじくれない
-                If Microsoft.VisualBasic.Left(tempStr, "ch ".Length) = "ch " And scCurrentNum > 0 Then
+                If Microsoft.VisualBasic.Left(tempStr, TEXT_HEAD.Length) = TEXT_HEAD And scCurrentNum > 0 Then
                     element = cboAfterMojishu(scCurrentNum - 1).SelectedIndex
 
                     'サイズ変更の場合、ある一行の文字列の長さを"で決定する

@@ -16,7 +16,7 @@ Partial Public Class frmLGChange
         Dim ret As Boolean
         ' Without jwc_temp.txt the change button stays disabled and the text defaults are not
         ' loaded.
-        ret = My.Computer.FileSystem.FileExists("jwc_temp.txt")
+        ret = My.Computer.FileSystem.FileExists(DEFAULT_JWC_FILE)
         If ret = False Then
             MessageBox.Show("jwc_temp.txtがないので変更処理は行えません", "注意", _
                 MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -26,15 +26,15 @@ Partial Public Class frmLGChange
         End If
         ' The settings file is read last so that its values override the defaults set above. A
         ' missing LLGS.set leaves the defaults in place.
-        Me.readLLGS("LLGS.set")
+        Me.readLLGS(DEFAULT_SETTING_FILE)
     End Sub
 
     'ファイル操作----
-    Private Sub readLLGS(Optional ByVal LLGSFile As String = "LLGS.set")
+    Private Sub readLLGS(Optional ByVal LLGSFile As String = DEFAULT_SETTING_FILE)
         Dim data As String
         Dim dv As Integer
         Dim enc As System.Text.Encoding = _
-            System.Text.Encoding.GetEncoding("Shift-JIS")
+            System.Text.Encoding.GetEncoding(DEFAULT_ENCODE)
         Dim vals() As String
         Dim i, j As Integer
         Dim isNewVer As Boolean = False
@@ -43,7 +43,7 @@ Partial Public Class frmLGChange
         ' even the title.
         If Dir(LLGSFile) = "" Then Return
         currentFileName = LLGSFile
-        Me.Text = "属性変更ツール2 - [" & currentFileName & "]"
+        Me.Text = FORM_TITLE & " - [" & currentFileName & "]"
         'ファイルを開く
         Using sr As New System.IO.StreamReader(LLGSFile, enc)
 
@@ -53,7 +53,7 @@ Partial Public Class frmLGChange
             ' follow. Any other first line is read as the before-group value of the older
             ' one-value-per-line format.
             If sr.Peek >= 0 Then
-                If data = "Ver 2.0" Then
+                If data = VERSION2 Then
                     isNewVer = True
                 End If
             End If
@@ -69,7 +69,7 @@ Partial Public Class frmLGChange
 
                 If sr.Peek >= 0 Then
                     data = sr.ReadLine()
-                    vals = data.Split(",")
+                    vals = data.Split(SETTING_SEPARATE)
                     For i = 0 To UBound(txtAfterGroup, 1)
                         ' writeLLGS ends every value line with a comma, so Split gives one extra empty
                         ' element. Stopping at UBound(vals) drops it: 16 values plus the comma give 17
@@ -81,7 +81,7 @@ Partial Public Class frmLGChange
                 End If
                 If sr.Peek >= 0 Then
                     data = sr.ReadLine()
-                    vals = data.Split(",")
+                    vals = data.Split(SETTING_SEPARATE)
                     For i = 0 To UBound(txtAfterLayer, 1)
                         If i >= UBound(vals, 1) Then Exit For
                         Me.txtAfterLayer(i).Text = Me.convHex(vals(i))
@@ -94,7 +94,7 @@ Partial Public Class frmLGChange
                     If sr.Peek < 0 Then Exit For
 
                     data = sr.ReadLine()   'グループコントロール
-                    vals = data.Split(",")
+                    vals = data.Split(SETTING_SEPARATE)
                     ' Both index loops use the bound of the first dimension, as writeLLGS does, so the
                     ' count read per row matches the count written.
                     For j = 0 To UBound(Me.afterGroup, 1) '16組のカンマ分け
@@ -104,7 +104,7 @@ Partial Public Class frmLGChange
                     If sr.Peek < 0 Then Exit For
 
                     data = sr.ReadLine()   'レイヤーコントロール
-                    vals = data.Split(",")
+                    vals = data.Split(SETTING_SEPARATE)
                     For j = 0 To UBound(Me.afterLayer, 1) '16組のカンマ分け
                         If j >= UBound(vals, 1) Then Exit For
                         Me.afterLayer(i, j) = Me.convHex(vals(j))
@@ -113,7 +113,7 @@ Partial Public Class frmLGChange
 
                 If sr.Peek >= 0 Then
                     data = sr.ReadLine()   '色データ
-                    vals = data.Split(",")
+                    vals = data.Split(SETTING_SEPARATE)
                     For i = 0 To UBound(Me.cboAfterColor, 1) '16組のカンマ分け
                         If i >= UBound(vals, 1) Then Exit For
                         Me.cboAfterColor(i).Text = Me.convHex(vals(i))
@@ -121,7 +121,7 @@ Partial Public Class frmLGChange
                 End If
                 If sr.Peek >= 0 Then
                     data = sr.ReadLine()   '文字属性データ
-                    vals = data.Split(",")
+                    vals = data.Split(SETTING_SEPARATE)
                     For i = 0 To UBound(Me.cboAfterMojishu, 1) '16組のカンマ分け
                         If i >= UBound(vals, 1) Then Exit For
                         Me.cboAfterMojishu(i).Text = Me.convHex(vals(i))
@@ -129,7 +129,7 @@ Partial Public Class frmLGChange
                 End If
                 If sr.Peek >= 0 Then
                     data = sr.ReadLine()   'フォントデータ
-                    vals = data.Split(",")
+                    vals = data.Split(SETTING_SEPARATE)
                     For i = 0 To UBound(Me.cboAfterFont, 1) '2組のカンマ分け
                         If i >= UBound(vals, 1) Then Exit For
                         Me.cboAfterFont(i).Text = vals(i)
@@ -208,42 +208,42 @@ Partial Public Class frmLGChange
         End Using
     End Sub
 
-    Private Sub writeLLGS(Optional ByVal LLGSFile As String = "LLGS.set")
+    Private Sub writeLLGS(Optional ByVal LLGSFile As String = DEFAULT_SETTING_FILE)
         Dim i, j As Integer
         Dim wdata As String
 
-        Dim sw As New System.IO.StreamWriter(LLGSFile, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
+        Dim sw As New System.IO.StreamWriter(LLGSFile, False, System.Text.Encoding.GetEncoding(DEFAULT_ENCODE))
 
         currentFileName = LLGSFile
-        Me.Text = "属性変更ツール2 - [" & currentFileName & "]"
+        Me.Text = FORM_TITLE & " - [" & currentFileName & "]"
         ' This header must stay exactly "Ver 2.0", because readLLGS compares it as is to choose
         ' the format.
-        sw.WriteLine("Ver 2.0")
+        sw.WriteLine(VERSION2)
         sw.WriteLine(Me.cboBeforeGroup.Text)
         wdata = ""
         ' Every value is followed by a comma, including the last one. readLLGS relies on this
         ' trailing comma when it checks the element count.
         For i = 0 To UBound(Me.txtAfterGroup, 1)
-            wdata &= Me.txtAfterGroup(i).Text & ","
+            wdata &= Me.txtAfterGroup(i).Text & SETTING_SEPARATE
         Next
         sw.WriteLine(wdata)
         wdata = ""
         For i = 0 To UBound(Me.txtAfterLayer, 1)
-            wdata &= Me.txtAfterLayer(i).Text & ","
+            wdata &= Me.txtAfterLayer(i).Text & SETTING_SEPARATE
         Next
         sw.WriteLine(wdata)
 
         For i = 0 To Me.afterGroup.GetUpperBound(0)
             wdata = ""
             For j = 0 To Me.afterGroup.GetUpperBound(0)
-                wdata &= Me.afterGroup(i, j) & ","
+                wdata &= Me.afterGroup(i, j) & SETTING_SEPARATE
             Next
 
             'グループコントロール
             sw.WriteLine(wdata)
             wdata = ""
             For j = 0 To Me.afterLayer.GetUpperBound(0)
-                wdata &= Me.afterLayer(i, j) & ","
+                wdata &= Me.afterLayer(i, j) & SETTING_SEPARATE
             Next
 
             'レイヤーコントロール
@@ -252,19 +252,19 @@ Partial Public Class frmLGChange
 
         wdata = ""
         For i = 0 To Me.cboAfterColor.GetUpperBound(0)
-            wdata &= Me.cboAfterColor(i).Text & ","
+            wdata &= Me.cboAfterColor(i).Text & SETTING_SEPARATE
         Next
         '色データ
         sw.WriteLine(wdata)
         wdata = ""
         For i = 0 To Me.cboAfterMojishu.GetUpperBound(0)
-            wdata &= Me.cboAfterMojishu(i).Text & ","
+            wdata &= Me.cboAfterMojishu(i).Text & SETTING_SEPARATE
         Next
         '文字属性データ
         sw.WriteLine(wdata)
         wdata = ""
         For i = 0 To Me.cboAfterFont.GetUpperBound(0)
-            wdata &= Me.cboAfterFont(i).Text & ","
+            wdata &= Me.cboAfterFont(i).Text & SETTING_SEPARATE
         Next
         'フォントデータ
         sw.WriteLine(wdata)
@@ -373,7 +373,7 @@ Partial Public Class frmLGChange
         Dim ret As DialogResult
         Dim op_stat As Boolean = False
 
-        Me.OFD1.Filter = "setファイル(*.set)|*.set|すべてのファイル|*.*"
+        Me.OFD1.Filter = FILE_FILTER
         ret = Me.OFD1.ShowDialog()
 
         If ret <> DialogResult.OK Then
@@ -392,7 +392,7 @@ Partial Public Class frmLGChange
         Me.setDefaultLayer()        '初期化する
         Me.setDefaultColor()
 
-        Dim bret As Boolean = My.Computer.FileSystem.FileExists("jwc_temp.txt")
+        Dim bret As Boolean = My.Computer.FileSystem.FileExists(DEFAULT_JWC_FILE)
         If bret = False Then
             Me.btnChange.Enabled = False
         Else
