@@ -480,7 +480,7 @@ Partial Public Class frmLGChange
 
 
     Private Function setTextXY(ByVal strJWText As String, ByVal textX As Double, ByVal textY As Double) As String
-        Dim i As Integer, strText As String
+        Dim i As Integer
 
         Dim strJWTextArray() As String
         ' Split() breaks at every whitespace character and keeps empty entries, so fields 1 and 2
@@ -493,9 +493,7 @@ Partial Public Class frmLGChange
         For i = LBound(strJWTextArray) To UBound(strJWTextArray)
             strJWText = strJWText & " " & strJWTextArray(i)
         Next i
-        strText = Mid(strJWText, 2)
-
-        Return strText
+        Return Mid(strJWText, 2)
     End Function
 
     Private Function getTextX(ByVal strJWText As String) As Double

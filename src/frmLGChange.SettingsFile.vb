@@ -13,11 +13,9 @@ Partial Public Class frmLGChange
 
         Me.setDefaultLayer()
         Me.setDefaultColor()
-        Dim ret As Boolean
         ' Without jwc_temp.txt the change button stays disabled and the text defaults are not
         ' loaded.
-        ret = My.Computer.FileSystem.FileExists(DEFAULT_JWC_FILE)
-        If ret = False Then
+        If My.Computer.FileSystem.FileExists(DEFAULT_JWC_FILE) = False Then
             MessageBox.Show("jwc_temp.txtがないので変更処理は行えません", "注意", _
                 MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.btnChange.Enabled = False
@@ -392,8 +390,7 @@ Partial Public Class frmLGChange
         Me.setDefaultLayer()        '初期化する
         Me.setDefaultColor()
 
-        Dim bret As Boolean = My.Computer.FileSystem.FileExists(DEFAULT_JWC_FILE)
-        If bret = False Then
+        If My.Computer.FileSystem.FileExists(DEFAULT_JWC_FILE) = False Then
             Me.btnChange.Enabled = False
         Else
             Me.setDefaultMoji()

@@ -14,6 +14,6 @@ Partial Public Class frmVersion
     Private Sub frmVersion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Replaces the designer placeholder text at load, so the label shows the assembly's
         ' product version rather than a fixed string.
-        Me.lblVersion.Text = "Version " + System.Windows.Forms.Application.ProductVersion.ToString()
+        Me.lblVersion.Text = "Version " + System.Windows.Forms.Application.ProductVersion
     End Sub
 End Class
